@@ -1,5 +1,3 @@
-Imports System.IO
-
 Namespace workIni
 
     ''' <summary>
@@ -41,12 +39,12 @@ Namespace workIni
                 End If
                 lines.Insert(sectionEnd, key & "=" & value)
             End If
-            File.WriteAllLines(path, lines)
+            IO.File.WriteAllLines(path, lines)
         End Sub
 
         Private Function ReadLines() As List(Of String)
-            If Not File.Exists(path) Then Return New List(Of String)
-            Return File.ReadAllLines(path).ToList()
+            If Not IO.File.Exists(path) Then Return New List(Of String)
+            Return IO.File.ReadAllLines(path).ToList()
         End Function
 
         ''' <summary>

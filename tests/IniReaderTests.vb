@@ -1,5 +1,3 @@
-Imports Gold__DriveSpace_3.workIni
-
 Public Class IniReaderTests
 
     Private ReadOnly file As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())

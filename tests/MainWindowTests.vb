@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports Gold__DriveSpace_3
-Imports Gold__DriveSpace_3.workIni
-
 Public Class MainWindowTests
 
     Private Shared Function Usage(ByVal slot As String) As Integer

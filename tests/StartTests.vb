@@ -1,5 +1,3 @@
-Imports Gold__DriveSpace_3.workIni
-
 Public Class StartTests
 
     <Fact>

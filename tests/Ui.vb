@@ -1,9 +1,3 @@
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Reflection
-Imports System.Threading
-Imports Gold__DriveSpace_3
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
@@ -113,8 +107,9 @@ Friend Class ProgramSession
     ''' <summary>Pumps this thread's messages until done holds; fails after the given seconds.</summary>
     Sub WaitFor(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 40)
         Dim deadline = DateTime.Now.AddSeconds(seconds)
-        Do Until done()
+        Do
             If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+            If done() Then Return
             If DateTime.Now > deadline Then Throw New TimeoutException("Messages so far: " & String.Join(" | ", Messages))
             Application.DoEvents()
             Thread.Sleep(20)

@@ -1,7 +1,3 @@
-Imports System.Drawing.Imaging
-Imports Gold__DriveSpace_3
-Imports Gold__DriveSpace_3.workIni
-
 Public Class UpdateTests
 
     Private Const NewerVersionFound As String = "Byla nalezena novější verze 3.1" & vbCrLf & "Chcete jí stáhnout a nainstalovat?"

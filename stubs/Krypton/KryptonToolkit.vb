@@ -1,7 +1,6 @@
 ' Stand-in for the Krypton toolkit (ComponentFactory.Krypton.Toolkit), which no package registry
 ' here serves. Each control is the Windows Forms control that does the same job, with only the
 ' members that the program's forms use; styles and palette settings are kept but not drawn.
-Imports System.ComponentModel
 
 Public Class KryptonForm
     Inherits Form
@@ -9,15 +8,15 @@ End Class
 
 Public Class KryptonPanel
     Inherits Panel
-    Implements ISupportInitialize
+    Implements ComponentModel.ISupportInitialize
 
     Public Property PanelBackStyle As PaletteBackStyle
     Public Property PaletteMode As PaletteMode
 
-    Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+    Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
     End Sub
 
-    Public Sub EndInit() Implements ISupportInitialize.EndInit
+    Public Sub EndInit() Implements ComponentModel.ISupportInitialize.EndInit
     End Sub
 End Class
 
@@ -79,9 +78,9 @@ End Class
 
 ''' <summary>Keeps exactly one of its buttons checked.</summary>
 Public Class KryptonCheckSet
-    Inherits Component
+    Inherits ComponentModel.Component
 
-    Public Sub New(container As IContainer)
+    Public Sub New(container As ComponentModel.IContainer)
         container.Add(Me)
         CheckButtons = New CheckButtonCollection(Me)
     End Sub
@@ -118,7 +117,7 @@ End Class
 ''' <summary>A container whose children go in Panel, under a header showing ValuesPrimary.Heading.</summary>
 Public Class KryptonHeaderGroup
     Inherits Control
-    Implements ISupportInitialize
+    Implements ComponentModel.ISupportInitialize
 
     Private ReadOnly primaryHeader As New Label With {.Dock = DockStyle.Top, .Height = 24, .TextAlign = ContentAlignment.MiddleLeft,
         .BackColor = SystemColors.ActiveCaption, .ForeColor = SystemColors.ActiveCaptionText}
@@ -152,10 +151,10 @@ Public Class KryptonHeaderGroup
         End Set
     End Property
 
-    Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+    Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
     End Sub
 
-    Public Sub EndInit() Implements ISupportInitialize.EndInit
+    Public Sub EndInit() Implements ComponentModel.ISupportInitialize.EndInit
     End Sub
 End Class
 

@@ -2,9 +2,6 @@
 ' folder on 127.0.0.1 only: UpdateServer.exe PORT FOLDER. The program reaches it as its HTTP proxy
 ' (http_proxy=http://127.0.0.1:PORT), so a request line carries the full URL, and the URL's path
 ' names the file under the folder. A missing file is answered with 404.
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
 
 Module UpdateServer
 
