@@ -6,6 +6,7 @@ Public Class ActivationTests
                    Sub(session)
                        session.WhileActivating =
                            Sub(dialog)
+                               session.WaitFor(Function() dialog.PictureBox6.Width < 150)
                                Dim opened = DateTime.Now
                                Dim width = dialog.PictureBox6.Width
                                session.WaitFor(Function() DateTime.Now > opened.AddSeconds(1))

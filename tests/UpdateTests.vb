@@ -24,6 +24,25 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
+    Sub YesDownloadsTheInstallerBesideTheProgramAndStartsIt()
+        Dim folder = Site("aktual/vergds.txt", "3.1")
+        Dim installer = File.ReadAllBytes(Path.Combine(ProgramFolder, "gds.exe"))
+        Directory.CreateDirectory(Path.Combine(folder, "download"))
+        File.WriteAllBytes(Path.Combine(folder, "download/gds.exe"), installer)
+        Serving(folder,
+                Sub() RunProgram("/,C,D,E,F,G",
+                                 Sub(session)
+                                     session.Answer = Function(text) DialogResult.No
+                                     Dim main = session.Start()
+                                     File.Delete(Path.Combine(ProgramFolder, "gds.exe"))
+                                     session.Answer = Function(text) DialogResult.Yes
+                                     main.KryptonButton1.PerformClick()
+                                     Assert.Equal({NewerVersionFound, NewerVersionFound}, session.Messages)
+                                     Assert.Equal(installer, File.ReadAllBytes(Path.Combine(ProgramFolder, "gds.exe")))
+                                 End Sub))
+    End Sub
+
+    <Fact>
     Sub StartCheckIsSilentUnlessANewerVersionIsServed()
         Dim folder = Site("aktual/vergds.txt", "3.0")
         Serving(folder,
