@@ -134,7 +134,7 @@ Partial Public Class Form1
 
             If verzesoub > verzeprogramu Then
                 If MsgBox("Byla nalezena novější verze " & verzesoub & vbNewLine & "Chcete jí stáhnout a nainstalovat?", MsgBoxStyle.YesNo, "Kontrola aktualizací") = MsgBoxResult.Yes Then
-                    My.Computer.Network.DownloadFile("http://www.drivetool.example/download/gds.exe", My.Application.Info.DirectoryPath & "\gds.exe", Nothing, Nothing, True, 999999, True)
+                    My.Computer.Network.DownloadFile("https://www.drivetool.example/download/gds.exe", My.Application.Info.DirectoryPath & "\gds.exe", Nothing, Nothing, True, 999999, True)
                     Process.Start(My.Application.Info.DirectoryPath & "\gds.exe")
 
                 End If
@@ -143,6 +143,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            FileClose(1)
             MsgBox("Kontrolu aktualizací nelze dokončit")
         End Try
 
@@ -162,7 +163,7 @@ Partial Public Class Form1
 
             If verzesoub > verzeprogramu Then
                 If MsgBox("Byla nalezena novější verze " & verzesoub & vbNewLine & "Chcete jí stáhnout a nainstalovat?", MsgBoxStyle.YesNo, "Kontrola aktualizací") = MsgBoxResult.Yes Then
-                    My.Computer.Network.DownloadFile("http://www.drivetool.example/download/gds.exe", My.Application.Info.DirectoryPath & "\gds.exe", Nothing, Nothing, True, 999999, True)
+                    My.Computer.Network.DownloadFile("https://www.drivetool.example/download/gds.exe", My.Application.Info.DirectoryPath & "\gds.exe", Nothing, Nothing, True, 999999, True)
                     Process.Start(My.Application.Info.DirectoryPath & "\gds.exe")
 
                 End If
@@ -171,6 +172,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            FileClose(1)
             MsgBox("Kontrolu aktualizací nelze dokončit")
         End Try
     End Sub
@@ -192,16 +194,16 @@ Partial Public Class Form1
             FileOpen(2, My.Application.Info.DirectoryPath & "\dwnn.txt", OpenMode.Input)
 
             verzesoub = LineInput(2)
+            FileClose(2)
 
             If ini.ReadString("New", "last", "20090101") < verzesoub Then
 
                 My.Computer.Network.DownloadFile("http://www.drivetool.example/aktual/new.png", My.Application.Info.DirectoryPath & "\new.png", Nothing, Nothing, False, 999999, True)
                 ini.Write("New", "last", verzesoub)
-                FileClose(2)
-                Form2.ShowDialog()
+                Invoke(New MethodInvoker(Sub() Form2.ShowDialog()))
             End If
         Catch ex As Exception
-
+            FileClose(2)
         End Try
 
     End Sub

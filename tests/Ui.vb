@@ -17,6 +17,9 @@ Module Ui
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & ServerPort)
     End Sub
 
+    ''' <summary>The requests the stand-in printed, as method and full URL, while it served the test.</summary>
+    Public Requests As Concurrent.ConcurrentQueue(Of String)
+
     ''' <summary>The folder the program runs from, where it keeps set.ini.</summary>
     Public ReadOnly Property ProgramFolder As String
         Get
@@ -60,10 +63,21 @@ Module Ui
         Using server = Process.Start(New ProcessStartInfo("mono", "UpdateServer.exe " & ServerPort & " """ & folder & """") With {
             .UseShellExecute = False, .RedirectStandardOutput = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory})
             server.StandardOutput.ReadLine()
+            Dim served As New Concurrent.ConcurrentQueue(Of String)
+            Requests = served
+            Dim reading As New Thread(Sub()
+                                          Dim line = server.StandardOutput.ReadLine()
+                                          Do While line IsNot Nothing
+                                              served.Enqueue(line)
+                                              line = server.StandardOutput.ReadLine()
+                                          Loop
+                                      End Sub) With {.IsBackground = True}
+            reading.Start()
             Try
                 test()
             Finally
                 server.Kill()
+                reading.Join()
             End Try
         End Using
     End Sub

@@ -32,13 +32,15 @@ Public Class UpdateTests
         Serving(folder,
                 Sub() RunProgram("/,C,D,E,F,G",
                                  Sub(session)
-                                     session.Answer = Function(text) DialogResult.No
+                                     session.Answer = Function(text) DialogResult.Yes
                                      Dim main = session.Start()
                                      File.Delete(Path.Combine(ProgramFolder, "gds.exe"))
-                                     session.Answer = Function(text) DialogResult.Yes
                                      main.KryptonButton1.PerformClick()
                                      Assert.Equal({NewerVersionFound, NewerVersionFound}, session.Messages)
                                      Assert.Equal(installer, File.ReadAllBytes(Path.Combine(ProgramFolder, "gds.exe")))
+                                     Dim installerRequests = Function() Requests.Where(Function(request) request.EndsWith("/gds.exe")).ToArray()
+                                     session.WaitFor(Function() installerRequests().Length = 2, 5)
+                                     Assert.Equal({"GET https://www.drivetool.example/download/gds.exe", "GET https://www.drivetool.example/download/gds.exe"}, installerRequests())
                                  End Sub))
     End Sub
 
@@ -74,14 +76,20 @@ Public Class UpdateTests
                                Sub(session)
                                    session.WhileActivating =
                                        Sub(dialog)
-                                           session.WaitFor(Function() Application.OpenForms.OfType(Of Form2).Any(Function(form) form.Visible))
-                                           Dim news = Application.OpenForms.OfType(Of Form2).First(Function(form) form.Visible)
-                                           Try
-                                               Assert.Equal(New Size(3, 2), news.PictureBox1.Image.Size)
-                                               Assert.Equal("20261215", New IniReader(SetIni).ReadString("New", "last", ""))
-                                           Finally
-                                               news.Invoke(New Action(AddressOf news.Close))
-                                           End Try
+                                           ' The news window is modal, so a timer looks at it and closes it.
+                                           Dim shown As Size? = Nothing
+                                           Using watch As New Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                                               AddHandler watch.Tick, Sub()
+                                                                          Dim news = Application.OpenForms.OfType(Of Form2).FirstOrDefault(Function(form) form.Visible)
+                                                                          If news Is Nothing Then Return
+                                                                          watch.Enabled = False
+                                                                          shown = news.PictureBox1.Image.Size
+                                                                          news.BeginInvoke(New Action(AddressOf news.Close))
+                                                                      End Sub
+                                               session.WaitFor(Function() shown.HasValue)
+                                           End Using
+                                           Assert.Equal(New Size(3, 2), shown)
+                                           Assert.Equal("20261215", New IniReader(SetIni).ReadString("New", "last", ""))
                                        End Sub
                                    session.Start()
                                End Sub)
