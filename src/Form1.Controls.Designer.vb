@@ -12,7 +12,7 @@ Partial Class Form1
     Friend WithEvents KryptonHeaderGroup1 As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
     Friend WithEvents KryptonHeaderGroup2 As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
     Friend WithEvents KryptonHeaderGroup3 As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
-    Friend WithEvents rp01ing As System.Windows.Forms.PictureBox
+    Friend WithEvents rp01img As System.Windows.Forms.PictureBox
     Friend WithEvents RP01 As System.Windows.Forms.Panel
     Friend WithEvents rp03img As System.Windows.Forms.PictureBox
     Friend WithEvents rp02img As System.Windows.Forms.PictureBox

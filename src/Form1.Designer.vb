@@ -45,7 +45,7 @@ Partial Class Form1
         Me.rp04img = New System.Windows.Forms.PictureBox
         Me.rp03img = New System.Windows.Forms.PictureBox
         Me.rp02img = New System.Windows.Forms.PictureBox
-        Me.rp01ing = New System.Windows.Forms.PictureBox
+        Me.rp01img = New System.Windows.Forms.PictureBox
         Me.KryptonHeaderGroup2 = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
         Me.Panel9 = New System.Windows.Forms.Panel
         Me.Panel7 = New System.Windows.Forms.Panel
@@ -159,7 +159,7 @@ Partial Class Form1
         CType(Me.rp04img, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.rp03img, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.rp02img, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.rp01ing, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.rp01img, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.KryptonHeaderGroup2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.KryptonHeaderGroup2.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.KryptonHeaderGroup2.Panel.SuspendLayout()
@@ -395,7 +395,7 @@ Partial Class Form1
         Me.KryptonHeaderGroup1.Panel.Controls.Add(Me.rp04img)
         Me.KryptonHeaderGroup1.Panel.Controls.Add(Me.rp03img)
         Me.KryptonHeaderGroup1.Panel.Controls.Add(Me.rp02img)
-        Me.KryptonHeaderGroup1.Panel.Controls.Add(Me.rp01ing)
+        Me.KryptonHeaderGroup1.Panel.Controls.Add(Me.rp01img)
         Me.KryptonHeaderGroup1.Size = New System.Drawing.Size(447, 139)
         Me.KryptonHeaderGroup1.TabIndex = 1
         Me.KryptonHeaderGroup1.Text = "Rychlý přehled využití jednotek"
@@ -636,15 +636,15 @@ Partial Class Form1
         Me.rp02img.TabIndex = 5
         Me.rp02img.TabStop = False
         '
-        'rp01ing
+        'rp01img
         '
-        Me.rp01ing.BackColor = System.Drawing.Color.Transparent
-        Me.rp01ing.Image = CType(resources.GetObject("rp01ing.Image"), System.Drawing.Image)
-        Me.rp01ing.Location = New System.Drawing.Point(12, 4)
-        Me.rp01ing.Name = "rp01ing"
-        Me.rp01ing.Size = New System.Drawing.Size(32, 32)
-        Me.rp01ing.TabIndex = 4
-        Me.rp01ing.TabStop = False
+        Me.rp01img.BackColor = System.Drawing.Color.Transparent
+        Me.rp01img.Image = CType(resources.GetObject("rp01img.Image"), System.Drawing.Image)
+        Me.rp01img.Location = New System.Drawing.Point(12, 4)
+        Me.rp01img.Name = "rp01img"
+        Me.rp01img.Size = New System.Drawing.Size(32, 32)
+        Me.rp01img.TabIndex = 4
+        Me.rp01img.TabStop = False
         '
         'KryptonHeaderGroup2
         '
@@ -1957,7 +1957,7 @@ Partial Class Form1
         CType(Me.rp04img, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.rp03img, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.rp02img, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.rp01ing, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.rp01img, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.KryptonHeaderGroup2.Panel, System.ComponentModel.ISupportInitialize).EndInit()
         Me.KryptonHeaderGroup2.Panel.ResumeLayout(False)
         Me.KryptonHeaderGroup2.Panel.PerformLayout()

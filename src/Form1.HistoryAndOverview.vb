@@ -204,7 +204,7 @@ Partial Public Class Form1
                 Case Else : drIco = My.Resources._7
             End Select
             'Tlačitko s ikonou na hlavním panelu
-            If i = 1 Then btnDr1.Values.Image = drIco : rp01ing.Image = drIco
+            If i = 1 Then btnDr1.Values.Image = drIco : rp01img.Image = drIco
             If i = 2 Then btnDr2.Values.Image = drIco : rp02img.Image = drIco
             If i = 3 Then btnDr3.Values.Image = drIco : rp03img.Image = drIco
             If i = 4 Then btnDr4.Values.Image = drIco : rp04img.Image = drIco

@@ -48,7 +48,7 @@ Public Class MainWindowTests
                        Sub(session)
                            Dim main = session.Start()
                            Dim buttons = {main.btnDr1, main.btnDr2, main.btnDr3, main.btnDr4, main.btnDr5, main.btnDr6}
-                           Dim pictures = {main.rp01ing, main.rp02img, main.rp03img, main.rp04img, main.rp05img, main.rp06img}
+                           Dim pictures = {main.rp01img, main.rp02img, main.rp03img, main.rp04img, main.rp05img, main.rp06img}
                            Dim expected = {"a", "_7", "z", "_7", "m", "_7"}
                            For i = 0 To 5
                                Assert.Equal(expected(i), buttons(i).Values.Image.Tag)
