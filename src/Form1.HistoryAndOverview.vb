@@ -300,7 +300,7 @@ Partial Public Class Form1
     ''' If the drive can't be read, the detail panel is left as it was. The history still loads,
     ''' because it comes from the settings file.
     ''' </summary>
-    Private Sub KryptonCheckButton6_Click_1(sender As Object, e As EventArgs) Handles btnDr6.Click
+    Private Sub btnDr6_Click(sender As Object, e As EventArgs) Handles btnDr6.Click
         Try
             drive = My.Computer.FileSystem.GetDriveInfo(drv6)
             KryptonHeaderGroup2.ValuesPrimary.Heading = "Detailní informace o jednotce " & drv6
