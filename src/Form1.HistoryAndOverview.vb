@@ -218,14 +218,14 @@ Partial Public Class Form1
     ''' read gets a full-width grey bar with "?".
     ''' </summary>
     Private Sub RychlýPřehled()
-        Dim volnMiměRP As Integer 'Rychlý Přehled
+        Dim využitíRP As Integer 'Rychlý Přehled
 
         Try
             drive = My.Computer.FileSystem.GetDriveInfo(drv1)
             ' Int truncates, so 99.7% shows as 99%.
-            volnMiměRP = Int(100 * (drive.TotalSize - drive.TotalFreeSpace) / drive.TotalSize)
-            RP01.Size = New Size(volnMiměRP, RP01.Size.Height)
-            rp01lbl.Text = volnMiměRP & "%"
+            využitíRP = Int(100 * (drive.TotalSize - drive.TotalFreeSpace) / drive.TotalSize)
+            RP01.Size = New Size(využitíRP, RP01.Size.Height)
+            rp01lbl.Text = využitíRP & "%"
             RP01.BackColor = Color.FromArgb(192, 255, 191)
         Catch ex As Exception
             RP01.Size = New Size(100, RP01.Size.Height)
@@ -235,10 +235,10 @@ Partial Public Class Form1
 
         Try
             drive = My.Computer.FileSystem.GetDriveInfo(drv2)
-            volnMiměRP = Int(100 * (drive.TotalSize - drive.TotalFreeSpace) / drive.TotalSize)
+            využitíRP = Int(100 * (drive.TotalSize - drive.TotalFreeSpace) / drive.TotalSize)
             ' Every bar takes its height from RP01, so all six keep the same height.
-            RP02.Size = New Size(volnMiměRP, RP01.Size.Height)
-            rp02lbl.Text = volnMiměRP & "%"
+            RP02.Size = New Size(využitíRP, RP01.Size.Height)
+            rp02lbl.Text = využitíRP & "%"
             RP02.BackColor = Color.FromArgb(192, 255, 191)
         Catch ex As Exception
             RP02.Size = New Size(100, RP01.Size.Height)
@@ -248,9 +248,9 @@ Partial Public Class Form1
 
         Try
             drive = My.Computer.FileSystem.GetDriveInfo(drv3)
-            volnMiměRP = Int(100 * (drive.TotalSize - drive.TotalFreeSpace) / drive.TotalSize)
-            RP03.Size = New Size(volnMiměRP, RP01.Size.Height)
-            rp03lbl.Text = volnMiměRP & "%"
+            využitíRP = Int(100 * (drive.TotalSize - drive.TotalFreeSpace) / drive.TotalSize)
+            RP03.Size = New Size(využitíRP, RP01.Size.Height)
+            rp03lbl.Text = využitíRP & "%"
             RP03.BackColor = Color.FromArgb(192, 255, 191)
         Catch ex As Exception
             RP03.Size = New Size(100, RP01.Size.Height)
@@ -260,9 +260,9 @@ Partial Public Class Form1
 
         Try
             drive = My.Computer.FileSystem.GetDriveInfo(drv4)
-            volnMiměRP = Int(100 * (drive.TotalSize - drive.TotalFreeSpace) / drive.TotalSize)
-            RP04.Size = New Size(volnMiměRP, RP01.Size.Height)
-            rp04lbl.Text = volnMiměRP & "%"
+            využitíRP = Int(100 * (drive.TotalSize - drive.TotalFreeSpace) / drive.TotalSize)
+            RP04.Size = New Size(využitíRP, RP01.Size.Height)
+            rp04lbl.Text = využitíRP & "%"
             RP04.BackColor = Color.FromArgb(192, 255, 191)
         Catch ex As Exception
             RP04.Size = New Size(100, RP01.Size.Height)
@@ -272,9 +272,9 @@ Partial Public Class Form1
 
         Try
             drive = My.Computer.FileSystem.GetDriveInfo(drv5)
-            volnMiměRP = Int(100 * (drive.TotalSize - drive.TotalFreeSpace) / drive.TotalSize)
-            RP05.Size = New Size(volnMiměRP, RP01.Size.Height)
-            rp05lbl.Text = volnMiměRP & "%"
+            využitíRP = Int(100 * (drive.TotalSize - drive.TotalFreeSpace) / drive.TotalSize)
+            RP05.Size = New Size(využitíRP, RP01.Size.Height)
+            rp05lbl.Text = využitíRP & "%"
             RP05.BackColor = Color.FromArgb(192, 255, 191)
         Catch ex As Exception
             RP05.Size = New Size(100, RP01.Size.Height)
@@ -285,9 +285,9 @@ Partial Public Class Form1
         Try
             drive = My.Computer.FileSystem.GetDriveInfo(drv6)
 
-            volnMiměRP = Int(100 * (drive.TotalSize - drive.TotalFreeSpace) / drive.TotalSize)
-            RP06.Size = New Size(volnMiměRP, RP01.Size.Height)
-            rp06lbl.Text = volnMiměRP & "%"
+            využitíRP = Int(100 * (drive.TotalSize - drive.TotalFreeSpace) / drive.TotalSize)
+            RP06.Size = New Size(využitíRP, RP01.Size.Height)
+            rp06lbl.Text = využitíRP & "%"
             RP06.BackColor = Color.FromArgb(192, 255, 191)
         Catch ex As Exception
             RP06.Size = New Size(100, RP01.Size.Height)
