@@ -138,7 +138,7 @@ Partial Class Form1
         Me.KryptonButton2 = New ComponentFactory.Krypton.Toolkit.KryptonButton
         Me.KryptonButton1 = New ComponentFactory.Krypton.Toolkit.KryptonButton
         Me.KryptonLabel7 = New ComponentFactory.Krypton.Toolkit.KryptonLabel
-        Me.KryptonPanel3 = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+        Me.KryptonHeaderGroup4 = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
@@ -178,10 +178,10 @@ Partial Class Form1
         Me.KryptonPanel5.SuspendLayout()
         CType(Me.KryptonPanel4, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.KryptonPanel4.SuspendLayout()
-        CType(Me.KryptonPanel3, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.KryptonPanel3.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.KryptonPanel3.Panel.SuspendLayout()
-        Me.KryptonPanel3.SuspendLayout()
+        CType(Me.KryptonHeaderGroup4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.KryptonHeaderGroup4.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.KryptonHeaderGroup4.Panel.SuspendLayout()
+        Me.KryptonHeaderGroup4.SuspendLayout()
         Me.SuspendLayout()
         '
         'KryptonPanel1
@@ -1883,32 +1883,32 @@ Partial Class Form1
         Me.KryptonLabel7.Values.Image = Nothing
         Me.KryptonLabel7.Values.Text = "Program online"
         '
-        'KryptonPanel3
+        'KryptonHeaderGroup4
         '
-        Me.KryptonPanel3.CollapseTarget = ComponentFactory.Krypton.Toolkit.HeaderGroupCollapsedTarget.CollapsedToPrimary
-        Me.KryptonPanel3.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.ControlClient
-        Me.KryptonPanel3.GroupBorderStyle = ComponentFactory.Krypton.Toolkit.PaletteBorderStyle.ControlClient
-        Me.KryptonPanel3.HeaderStylePrimary = ComponentFactory.Krypton.Toolkit.HeaderStyle.Primary
-        Me.KryptonPanel3.HeaderStyleSecondary = ComponentFactory.Krypton.Toolkit.HeaderStyle.Secondary
-        Me.KryptonPanel3.HeaderVisibleSecondary = False
-        Me.KryptonPanel3.Location = New System.Drawing.Point(5, 79)
-        Me.KryptonPanel3.Name = "KryptonPanel3"
-        Me.KryptonPanel3.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Global
+        Me.KryptonHeaderGroup4.CollapseTarget = ComponentFactory.Krypton.Toolkit.HeaderGroupCollapsedTarget.CollapsedToPrimary
+        Me.KryptonHeaderGroup4.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.ControlClient
+        Me.KryptonHeaderGroup4.GroupBorderStyle = ComponentFactory.Krypton.Toolkit.PaletteBorderStyle.ControlClient
+        Me.KryptonHeaderGroup4.HeaderStylePrimary = ComponentFactory.Krypton.Toolkit.HeaderStyle.Primary
+        Me.KryptonHeaderGroup4.HeaderStyleSecondary = ComponentFactory.Krypton.Toolkit.HeaderStyle.Secondary
+        Me.KryptonHeaderGroup4.HeaderVisibleSecondary = False
+        Me.KryptonHeaderGroup4.Location = New System.Drawing.Point(5, 79)
+        Me.KryptonHeaderGroup4.Name = "KryptonHeaderGroup4"
+        Me.KryptonHeaderGroup4.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Global
         '
-        'KryptonPanel3.Panel
+        'KryptonHeaderGroup4.Panel
         '
-        Me.KryptonPanel3.Panel.Controls.Add(Me.KryptonPanel6)
-        Me.KryptonPanel3.Panel.Controls.Add(Me.KryptonPanel5)
-        Me.KryptonPanel3.Size = New System.Drawing.Size(448, 505)
-        Me.KryptonPanel3.TabIndex = 52
-        Me.KryptonPanel3.Text = "Další možnosti"
-        Me.KryptonPanel3.ValuesPrimary.Description = ""
-        Me.KryptonPanel3.ValuesPrimary.Heading = "Další možnosti"
-        Me.KryptonPanel3.ValuesPrimary.Image = Nothing
-        Me.KryptonPanel3.ValuesSecondary.Description = ""
-        Me.KryptonPanel3.ValuesSecondary.Heading = "Description"
-        Me.KryptonPanel3.ValuesSecondary.Image = Nothing
-        Me.KryptonPanel3.Visible = False
+        Me.KryptonHeaderGroup4.Panel.Controls.Add(Me.KryptonPanel6)
+        Me.KryptonHeaderGroup4.Panel.Controls.Add(Me.KryptonPanel5)
+        Me.KryptonHeaderGroup4.Size = New System.Drawing.Size(448, 505)
+        Me.KryptonHeaderGroup4.TabIndex = 52
+        Me.KryptonHeaderGroup4.Text = "Další možnosti"
+        Me.KryptonHeaderGroup4.ValuesPrimary.Description = ""
+        Me.KryptonHeaderGroup4.ValuesPrimary.Heading = "Další možnosti"
+        Me.KryptonHeaderGroup4.ValuesPrimary.Image = Nothing
+        Me.KryptonHeaderGroup4.ValuesSecondary.Description = ""
+        Me.KryptonHeaderGroup4.ValuesSecondary.Heading = "Description"
+        Me.KryptonHeaderGroup4.ValuesSecondary.Image = Nothing
+        Me.KryptonHeaderGroup4.Visible = False
         '
         'Timer1
         '
@@ -1925,7 +1925,7 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(191, Byte), Integer), CType(CType(219, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(457, 589)
-        Me.Controls.Add(Me.KryptonPanel3)
+        Me.Controls.Add(Me.KryptonHeaderGroup4)
         Me.Controls.Add(Me.KryptonPanel2)
         Me.Controls.Add(Me.KryptonPanel4)
         Me.Controls.Add(Me.KryptonHeaderGroup3)
@@ -1982,10 +1982,10 @@ Partial Class Form1
         CType(Me.KryptonPanel4, System.ComponentModel.ISupportInitialize).EndInit()
         Me.KryptonPanel4.ResumeLayout(False)
         Me.KryptonPanel4.PerformLayout()
-        CType(Me.KryptonPanel3.Panel, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.KryptonPanel3.Panel.ResumeLayout(False)
-        CType(Me.KryptonPanel3, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.KryptonPanel3.ResumeLayout(False)
+        CType(Me.KryptonHeaderGroup4.Panel, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.KryptonHeaderGroup4.Panel.ResumeLayout(False)
+        CType(Me.KryptonHeaderGroup4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.KryptonHeaderGroup4.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub

@@ -110,9 +110,9 @@ Partial Public Class Form1
 
     Private Sub KryptonCheckButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonCheckButton1.Click
         If KryptonCheckButton1.Checked = True Then
-            KryptonPanel3.Visible = True
+            KryptonHeaderGroup4.Visible = True
         Else
-            KryptonPanel3.Visible = False
+            KryptonHeaderGroup4.Visible = False
         End If
     End Sub
 

@@ -60,7 +60,7 @@ Partial Public Class Form1
     Friend WithEvents KryptonLabel23 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonLabel22 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonLabel21 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents KryptonPanel3 As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents KryptonHeaderGroup4 As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
     Friend WithEvents KryptonButton4 As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents KryptonLabel28 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonLabel27 As ComponentFactory.Krypton.Toolkit.KryptonLabel

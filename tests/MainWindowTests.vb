@@ -146,7 +146,7 @@ Public Class MainWindowTests
                    Sub(session)
                        Dim main = session.Start()
                        main.KryptonCheckButton1.PerformClick()
-                       Assert.True(main.KryptonPanel3.Visible)
+                       Assert.True(main.KryptonHeaderGroup4.Visible)
                        Dim boxes = {main.KryptonTextBox1, main.KryptonTextBox2, main.KryptonTextBox3, main.KryptonTextBox4, main.KryptonTextBox5, main.KryptonTextBox6}
                        Assert.Equal({"/", "C", "D", "E", "F", "G"}, boxes.Select(Function(box) box.Text))
                        main.KryptonTextBox2.Text = "H"
@@ -155,7 +155,7 @@ Public Class MainWindowTests
                        Dim settings As New IniReader(SetIni)
                        Assert.Equal({"/", "H", "D", "E", "F", "G"}, Enumerable.Range(1, 6).Select(Function(i) settings.ReadString("Drive", "drv" & i, "")))
                        main.KryptonCheckButton1.PerformClick()
-                       Assert.False(main.KryptonPanel3.Visible)
+                       Assert.False(main.KryptonHeaderGroup4.Visible)
                    End Sub)
     End Sub
 
